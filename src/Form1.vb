@@ -38,7 +38,7 @@ Public Class Form1
 
 #End Region
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim objWriter As StreamWriter
         ' First, handle the case where the .NET program has 
         ' a lock on the file from writing previously and didn't
