@@ -6,7 +6,6 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
         Friend ReadOnly Sqlite As New Mono.Data.Sqlite.SqliteConnection()
-        Private strConnection As String
 
         Public Sub New()
         End Sub
@@ -15,12 +14,8 @@ Namespace Global.System.Data.OleDb
             Me.ConnectionString = connectionString
         End Sub
 
-        Public Property ConnectionString() As String
-            Get
-                Return strConnection
-            End Get
+        Public WriteOnly Property ConnectionString() As String
             Set(ByVal value As String)
-                strConnection = value
                 Dim builder As New Common.DbConnectionStringBuilder()
                 builder.ConnectionString = value
                 ' As under Jet, a missing database file fails Open instead of being made empty.
