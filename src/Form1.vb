@@ -171,6 +171,9 @@ Public Class Form1
         Dim Degrees As String = txtDeg.Text
         Dim whole_minutes As String = TextBox6.Text
         Dim decimal_minutes As String = TextBox7.Text
+        If decimal_minutes = Nothing Then
+            decimal_minutes = 0
+        End If
         ' The String is converted to Double for the division and the quotient is stored back as
         ' text, so "30" / 60 gives "0.5".
         Dim conv_minutes As String = (decimal_minutes / 60)
@@ -179,7 +182,8 @@ Public Class Form1
         Dim Length As Integer = conv_minutes.Length
 
         ' Put code here if you're cutting off beginning.
-        Dim fromStart As String = Mid(conv_minutes, 3, Length - 2)
+        ' A quotient of one character, such as "0", leaves nothing.
+        Dim fromStart As String = Mid(conv_minutes, 3, Math.Max(Length - 2, 0))
         ' Put code here if you're only showing the first 6 characters
         Dim new_decimal As String = Mid(fromStart, 1, 6)
 

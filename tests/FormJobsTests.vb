@@ -103,6 +103,11 @@ Public Class FormJobsTests
         form.TextBox7.Text = "30"
         form.convertPB.PerformClick()
         Assert.Equal("4512.5", form.TextBox8.Text)
+        For Each noDecimals In {"", "0"}
+            form.TextBox7.Text = noDecimals
+            form.convertPB.PerformClick()
+            Assert.Equal("4512.", form.TextBox8.Text)
+        Next
     End Sub
 
     <Fact>
