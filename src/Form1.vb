@@ -70,6 +70,7 @@ Public Class Form1
                "Please verify that the filename is correct, and that you have read permissions for the desired directory." _
                & vbCrLf & vbCrLf & _
                "Exception: " & ex.Message)
+            Exit Sub
         Finally
             If Not IsNothing(objWriter) Then
                 objWriter.Close()

@@ -203,10 +203,10 @@ Public Class FormJobsTests
     End Sub
 
     <Fact>
-    Public Sub DiglineWithNoDisketteReportsTheFailureFirst()
+    Public Sub DiglineWithNoDisketteReportsOnlyTheFailure()
         Directory.Delete("A:", True)
         FillLine("4530.5", "10250.5", "4531.5", "10251.5", "Ramp")
-        Assert.Equal(2, Click(form.Button2).Count)
+        Assert.Equal(1, Click(form.Button2).Count)
         Assert.False(File.Exists("A:/newLine.txt"))
     End Sub
 
