@@ -312,31 +312,32 @@ Public Class Form1
     Function delete() As String
         ' Creates connection to the db
         ' deletes the current record 
+        Dim connDB As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
         Try
 
             Dim comDelete As New OleDbCommand
-            Dim connDB As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
             comDelete.CommandText = "Delete From TR_waypoints WHERE wID=?"
             ' The ? is positional. CInt(f6) throws on an empty or non-numeric id, the Catch
-            ' swallows it, and nothing is deleted.
+            ' reports it, and nothing is deleted.
             comDelete.Parameters.Add(New OleDbParameter("wID", CInt(f6)))
             comDelete.Connection = connDB
 
             comDelete.Connection.Open()
             comDelete.ExecuteNonQuery()
-            connDB.Close()
         Catch ex As Exception
-
+            MsgBox("The waypoint could not be deleted." & vbCrLf & vbCrLf & "Exception: " & ex.Message)
+        Finally
+            connDB.Close()
         End Try
     End Function
 
     Function updateRec() As String
         ' Creates connection to the db and updates the record
 
+        Dim connDB As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
         Try
 
             Dim comUpdate As New OleDbCommand
-            Dim connDB As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
 
             ' OLE DB matches each ? by position, not by name, so the five tb values and then wID
             ' must be added in exactly this order. tb3 holds the description because grid column 2
@@ -353,17 +354,20 @@ Public Class Form1
 
             comUpdate.Connection.Open()
             comUpdate.ExecuteNonQuery()
-            connDB.Close()
         Catch ex As Exception
+            MsgBox("The waypoint could not be updated." & vbCrLf & vbCrLf & "Exception: " & ex.Message)
+            Return ex.Message
+        Finally
+            connDB.Close()
         End Try
     End Function
 
     Function insertRec() As String
         ' Creates insert statement and creates a new waypoint
+        Dim connDB As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
         Try
 
             Dim comInsert As New OleDbCommand
-            Dim connDB As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
 
             ' Only the point B fields are forced to 0 when empty or non-numeric, and the 0 is
             ' written back into the textbox. Point A and the description go in as typed.
@@ -397,16 +401,19 @@ Public Class Form1
 
             comInsert.Connection.Open()
             comInsert.ExecuteNonQuery()
-            connDB.Close()
 
         Catch ex As Exception
-
+            MsgBox("The waypoint could not be added." & vbCrLf & vbCrLf & "Exception: " & ex.Message)
+            Return ex.Message
+        Finally
+            connDB.Close()
         End Try
 
     End Function
 
     Private Sub pbUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbUpdate.Click
-        updateRec()
+        ' A failed update returns its error and leaves tb1 to tb5 as typed.
+        If updateRec() IsNot Nothing Then Exit Sub
         loadGrid()
         ' Moving to row 0 raises CurrentCellChanged when the row changes, which refreshes tb1 to
         ' tb6 from the reloaded data.
@@ -534,7 +541,8 @@ Public Class Form1
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbAdd2WP.Click
         ' Inserts the new waypoint data into the db
-        insertRec()
+        ' A failed insert returns its error and keeps the new waypoint Textboxes.
+        If insertRec() IsNot Nothing Then Exit Sub
         loadGrid()
         DataGrid1.CurrentRowIndex = 0
 

@@ -153,6 +153,10 @@ Public Class FormJobsTests
     <Fact>
     Public Sub AddStoresTheNewWaypointAndClearsTheLine()
         FillLine("4530.5", "10250.5", "4531.5", "10251.5", "Ramp")
+        File.Move(database, database & ".away")
+        Assert.Equal(1, Click(form.pbAdd2WP).Count)
+        Assert.Equal("4530.5|10250.5|4531.5|10251.5|Ramp", String.Join("|", {form.TextBox1.Text, form.TextBox2.Text, form.TextBox3.Text, form.TextBox4.Text, form.TextBox5.Text}))
+        File.Move(database & ".away", database)
         form.pbAdd2WP.PerformClick()
         Assert.Equal("4530.5|10250.5|Ramp|4531.5|10251.5", Rows()(2))
         Assert.Equal(3, GridRows())
@@ -168,6 +172,10 @@ Public Class FormJobsTests
 
     <Fact>
     Public Sub UpdateChangesThePickedWaypoint()
+        f6 = ""
+        form.tb3.Text = "Haul road"
+        Assert.Equal(1, Click(form.pbUpdate).Count)
+        Assert.Equal("Haul road", form.tb3.Text)
         form.DataGrid1.CurrentRowIndex = 1
         form.tb1.Text = "4525"
         form.tb3.Text = "Spoil pile east"
