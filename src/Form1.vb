@@ -38,7 +38,7 @@ Public Class Form1
 
 #End Region
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim objWriter As StreamWriter
         ' First, handle the case where the .NET program has 
         ' a lock on the file from writing previously and didn't
@@ -539,7 +539,7 @@ Public Class Form1
         DataGrid1.CurrentRowIndex = 0
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbAdd2WP.Click
+    Private Sub pbAdd2WP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbAdd2WP.Click
         ' Inserts the new waypoint data into the db
         ' A failed insert returns its error and keeps the new waypoint Textboxes.
         If insertRec() IsNot Nothing Then Exit Sub
