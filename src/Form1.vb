@@ -231,20 +231,19 @@ Public Class Form1
     End Sub
 
     Private Sub copyPB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles copyPB.Click
-        Dim AreButtonsChecked As Boolean = True
         ' check ID1 button and copy new data to appropriate textbox
-        If CheckBox1.Checked = AreButtonsChecked Then
+        If CheckBox1.Checked Then
             ' Because the handlers keep at most one box checked, the converted value goes to
             ' exactly one of the four fields, or to none.
             TextBox1.Text = TextBox8.Text
         End If
-        If CheckBox2.Checked = AreButtonsChecked Then
+        If CheckBox2.Checked Then
             TextBox2.Text = TextBox8.Text
         End If
-        If CheckBox3.Checked = AreButtonsChecked Then
+        If CheckBox3.Checked Then
             TextBox3.Text = TextBox8.Text
         End If
-        If CheckBox4.Checked = AreButtonsChecked Then
+        If CheckBox4.Checked Then
             TextBox4.Text = TextBox8.Text
         End If
     End Sub
