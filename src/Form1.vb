@@ -52,18 +52,18 @@ Public Class Form1
             ' oh well, we tried
         End Try
         ' Ok, now do our stuff
-        Dim strline6 As String
+        Dim strDigline As String
         Dim point1_latitude As String = TextBox1.Text
         Dim point1_longitude As String = TextBox2.Text
         Dim point2_latitude As String = TextBox3.Text
         Dim point2_longitude As String = TextBox4.Text
         Dim point_description As String = TextBox5.Text
-        strline6 = point1_latitude & "," & point1_longitude & "," & point2_latitude & "," & point2_longitude & "," & point_description
+        strDigline = point1_latitude & "," & point1_longitude & "," & point2_latitude & "," & point2_longitude & "," & point_description
         Try
             objWriter = System.IO.File.AppendText("A:\newLine.txt")
             ' Write adds no line ending, so the file is one comma-separated line: A lat, A long, B
             ' lat, B long, description.
-            objWriter.Write(strline6)
+            objWriter.Write(strDigline)
             objWriter.Flush()
         Catch ex As Exception
             MsgBox("File could not be opened or written to." & vbCrLf & _
